@@ -116,7 +116,7 @@ Public Class frmOptions
         ElseIf BarFloodProtection.Value = 29 Then
             FloodProtection.Text = 75000
         ElseIf BarFloodProtection.Value = 30 Then
-            FloodProtection.Text = 900000
+            FloodProtection.Text = 90000
         ElseIf BarFloodProtection.Value = 31 Then
             FloodProtection.Text = 100000
         End If
