@@ -142,6 +142,7 @@ Public Class frmMain
         ' different digest for non-ASCII input. The digest is 16 bytes, which is 32 hex
         ' characters.
         Dim originalBytes As Byte() = md5.ComputeHash(utf8.GetBytes(toEncrypt))
+        MD5Encrypted.Text = BitConverter.ToString(originalBytes).Replace("-", "").ToLower()
     End Sub
 
     Private Sub SendQueryToDatabase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendQueryToDatabase.Click
