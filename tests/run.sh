@@ -6,4 +6,4 @@ cd "$(dirname "$0")/.."
 dotnet build tests/L2JDatabaseEditor.Tests.vbproj -nologo -v q
 stubs/mariadb/start.sh
 runner="$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/net48/L2JDatabaseEditor.Tests.dll -noshadow -parallel none "$@"
+xvfb-run -a mono "$runner" tests/bin/Debug/net48/L2JDatabaseEditor.Tests.dll -noshadow -parallel none "$@"
