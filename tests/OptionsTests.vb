@@ -21,20 +21,21 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub SaveSettingsKeepsHostUserAndDatabaseButNotThePassword()
+        Dim host As String = "host-" & Guid.NewGuid().ToString("N")
         Dim options As frmOptions = OpenOptions()
-        options.connectIP.Text = "saved.host"
+        options.connectIP.Text = host
         options.connectDatabase.Text = "saved_db"
         Using boxes As New MessageBoxes()
             options.Button1.PerformClick()
             Assert.Equal({"|The settings has been saved!"}, boxes.Shown)
         End Using
         Dim stored As New My.MySettings()
-        Assert.Equal({"saved.host", User, "saved_db"}, {stored.HostIP, stored.Username, stored.Database})
+        Assert.Equal({host, User, "saved_db"}, {stored.HostIP, stored.Username, stored.Database})
 
         CloseForms()
         options = My.Forms.frmOptions
         options.Show()
-        Assert.Equal({"saved.host", User, "", "saved_db"}, {options.connectIP.Text, options.connectUsername.Text, options.connectPassword.Text, options.connectDatabase.Text})
+        Assert.Equal({host, User, "", "saved_db"}, {options.connectIP.Text, options.connectUsername.Text, options.connectPassword.Text, options.connectDatabase.Text})
     End Sub
 
     <Fact>
