@@ -78,7 +78,7 @@ Partial Class Credits
         Me.Version.Name = "Version"
         Me.Version.Size = New System.Drawing.Size(241, 20)
         Me.Version.TabIndex = 1
-        Me.Version.Text = "Version: 1.0"
+        Me.Version.Text = "Version: {0}.{1}"
         '
         'Copyright
         '

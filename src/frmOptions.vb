@@ -2,7 +2,7 @@ Imports MySql.Data.MySqlClient
 
 Public Class frmOptions
 
-    Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     Private Sub TestConnection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestConnection.Click
         ' Blocks the UI thread for three seconds before testing; the form does not repaint or take
