@@ -38,7 +38,7 @@ Public Class frmMain
 
         ' One connection serves all three queries below. Each block opens it and closes it in
         ' Finally, so the next Open finds it closed even after an error.
-        Dim MySqlConnection As MySqlConnection = New MySqlConnection("server=" & frmOptions.connectIP.Text & ";uid=" & frmOptions.connectUsername.Text & ";pwd=" & frmOptions.connectPassword.Text & ";database=" & frmOptions.connectDatabase.Text & ";")
+        Dim MySqlConnection As MySqlConnection = New MySqlConnection((New MySqlConnectionStringBuilder With {.Server = frmOptions.connectIP.Text, .UserID = frmOptions.connectUsername.Text, .Password = frmOptions.connectPassword.Text, .Database = frmOptions.connectDatabase.Text}).ConnectionString)
 
         '-----------------------------------------
         'Database Information Labels:
@@ -150,7 +150,7 @@ Public Class frmMain
         If SendQuery.Text = "" Then
             MessageBox.Show("You need to write a query first!")
         Else
-            Dim MySqlConnection As MySqlConnection = New MySqlConnection("server=" & frmOptions.connectIP.Text & ";uid=" & frmOptions.connectUsername.Text & ";pwd=" & frmOptions.connectPassword.Text & ";database=" & frmOptions.connectDatabase.Text & ";")
+            Dim MySqlConnection As MySqlConnection = New MySqlConnection((New MySqlConnectionStringBuilder With {.Server = frmOptions.connectIP.Text, .UserID = frmOptions.connectUsername.Text, .Password = frmOptions.connectPassword.Text, .Database = frmOptions.connectDatabase.Text}).ConnectionString)
             Dim SendQueryMyText As String
             SendQueryMyText = SendQuery.Text
             Dim SendQueryCmd As MySqlCommand = New MySqlCommand(SendQueryMyText, MySqlConnection)

@@ -11,7 +11,7 @@ Public Class frmOptions
 
         ' Built from the text boxes as they are now, so a test uses what is typed, not what was
         ' last saved.
-        Dim LoginTestServer As String = "server=" & connectIP.Text & ";uid=" & connectUsername.Text & ";pwd=" & connectPassword.Text & ";database=" & connectDatabase.Text & ";"
+        Dim LoginTestServer As String = (New MySqlConnectionStringBuilder With {.Server = connectIP.Text, .UserID = connectUsername.Text, .Password = connectPassword.Text, .Database = connectDatabase.Text}).ConnectionString
 
         Try
             ' Only MySqlException is caught; any other exception from opening goes to the caller.
@@ -19,6 +19,7 @@ Public Class frmOptions
             ' designer.
             Dim ConnectionTest As New MySqlConnection(LoginTestServer)
             ConnectionTest.Open()
+            ConnectionTest.Close()
             MessageBox.Show("Connection to the database is successful")
             DatabaseChecker.Text = "Connection to the database is successful"
             SpinningProgress1.ActiveSegmentColour = Color.DarkGreen

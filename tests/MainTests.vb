@@ -53,6 +53,21 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub APasswordWithASemicolonReachesTheServerAsItIs()
+        Using boxes As New MessageBoxes()
+            Dim options As frmOptions = OpenOptions()
+            options.connectPassword.Text = "wrong;pass"
+            options.ConnectServer.PerformClick()
+            Dim main As frmMain = My.Forms.frmMain
+            main.TabControl1.SelectedTab = main.TabPage2
+            main.SendQuery.Text = "SELECT 1"
+            main.SendQueryToDatabase.PerformClick()
+            Assert.Equal({"Error running query", "Error running query", "Error running query", "Error sending Query"}, boxes.Shown.Select(Function(shown) shown.Split("|"c)(0)))
+            Assert.All(boxes.Shown, Sub(shown) Assert.Contains("Access denied for user 'l2j'", shown))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AccountTabListsAtMostTheFloodProtectionNumberAndSelectsAName()
         For i As Integer = 1 To 105
             Sql("INSERT INTO accounts (login) VALUES (@p0)", "account" & i.ToString("000"))

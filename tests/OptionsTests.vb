@@ -47,13 +47,17 @@ Public Class OptionsTests
             Assert.InRange(watch.ElapsedMilliseconds, 3000, 6000)
             Assert.Equal("Connection to the database is successful", options.DatabaseChecker.Text)
             Assert.Equal({Drawing.Color.DarkGreen, Drawing.Color.Green}, {options.SpinningProgress1.ActiveSegmentColour, options.SpinningProgress1.TransistionSegmentColour})
+            ' Each test gives its connection back, so a second test opens no new one on the server.
+            Dim connections As Long = Sql("SELECT COUNT(*) FROM information_schema.PROCESSLIST WHERE USER = @p0", User)
+            options.TestConnection.PerformClick()
+            Assert.Equal(connections, Sql("SELECT COUNT(*) FROM information_schema.PROCESSLIST WHERE USER = @p0", User))
 
-            options.connectPassword.Text = "wrong"
+            options.connectPassword.Text = "wrong;pass"
             options.TestConnection.PerformClick()
             Assert.StartsWith("Authentication to host '127.0.0.1' for user 'l2j'", options.DatabaseChecker.Text)
             Assert.Contains("Access denied", options.DatabaseChecker.Text)
             Assert.Equal({Drawing.Color.DarkRed, Drawing.Color.Red}, {options.SpinningProgress1.ActiveSegmentColour, options.SpinningProgress1.TransistionSegmentColour})
-            Assert.Equal({"|Connection to the database is successful", "|" & options.DatabaseChecker.Text}, boxes.Shown)
+            Assert.Equal({"|Connection to the database is successful", "|Connection to the database is successful", "|" & options.DatabaseChecker.Text}, boxes.Shown)
         End Using
     End Sub
 
