@@ -84,22 +84,22 @@ Public Class frmMain
 
         '------------------------------
         'ACCOUNT----------------------
-        Dim ListAccounts As String
-        ListAccounts = "SELECT * FROM accounts LIMIT @limit"
-        Dim ListAccountsCMD As MySqlCommand = New MySqlCommand(ListAccounts, MySqlConnection)
-        Dim ListAccountsQuery As MySqlDataReader
+        Dim ListAccountsQuery As String
+        ListAccountsQuery = "SELECT * FROM accounts LIMIT @limit"
+        Dim ListAccountsCMD As MySqlCommand = New MySqlCommand(ListAccountsQuery, MySqlConnection)
+        Dim ListAccountsReader As MySqlDataReader
         Try
             ' CInt throws on blank or non-numeric text. That happens inside the Try, so the error
             ' box shows and the list stays empty. The value is bound as a parameter for LIMIT.
             ListAccountsCMD.Parameters.AddWithValue("@limit", CInt(frmOptions.FloodProtection.Text))
             MySqlConnection.Open()
-            ListAccountsQuery = ListAccountsCMD.ExecuteReader()
-            While ListAccountsQuery.Read()
+            ListAccountsReader = ListAccountsCMD.ExecuteReader()
+            While ListAccountsReader.Read()
                 ' Only the first column of each accounts row is listed.
-                Dim items = ListAccountsQuery.GetValue(0).ToString()
+                Dim items = ListAccountsReader.GetValue(0).ToString()
                 ListBoxAccounts.Items.Add(items)
             End While
-            ListAccountsQuery.Close()
+            ListAccountsReader.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error running query", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -126,10 +126,10 @@ Public Class frmMain
         For countlist = 0 To ListBoxAccounts.SelectedItems.Count - 1
             MyResults(countlist) = ListBoxAccounts.SelectedItems(countlist).ToString
         Next
-        Dim cyt As Integer
+        Dim countresults As Integer
         ' Each pass overwrites the text box, so the last selected item is the one shown.
-        For cyt = 0 To MyResults.Length - 1
-            infoAccountUsername.Text = MyResults(cyt)
+        For countresults = 0 To MyResults.Length - 1
+            infoAccountUsername.Text = MyResults(countresults)
         Next
     End Sub
 
@@ -141,8 +141,8 @@ Public Class frmMain
         ' The hash is taken over the UTF-8 bytes of the text. Another encoding would give a
         ' different digest for non-ASCII input. The digest is 16 bytes, which is 32 hex
         ' characters.
-        Dim originalBytes As Byte() = md5.ComputeHash(utf8.GetBytes(toEncrypt))
-        MD5Encrypted.Text = BitConverter.ToString(originalBytes).Replace("-", "").ToLower()
+        Dim hashedBytes As Byte() = md5.ComputeHash(utf8.GetBytes(toEncrypt))
+        MD5Encrypted.Text = BitConverter.ToString(hashedBytes).Replace("-", "").ToLower()
     End Sub
 
     Private Sub SendQueryToDatabase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendQueryToDatabase.Click
